@@ -28,6 +28,15 @@ Public Class ContactUsTests
         browser.FindElement(By.Id("ddlQuestions")).SendKeys("Shipping")
     End Sub
 
+    ' What the SMTP server has printed since its log held the given length.
+    Private Shared Function MailSince(ByVal length As Long) As String
+        Thread.Sleep(1000)
+        Using log As New FileStream(SmtpLog, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+            log.Position = length
+            Return New StreamReader(log).ReadToEnd()
+        End Using
+    End Function
+
     <Fact>
     Public Sub PageOpensWithItsTitleAndThePhoneBoxesTabOn()
         Using browser = OpenPage()
@@ -55,15 +64,6 @@ Public Class ContactUsTests
             Assert.Equal(True, browser.ExecuteScript("return window.notPosted"))
         End Using
     End Sub
-
-    ' What the SMTP server has printed since its log held the given length.
-    Private Shared Function MailSince(ByVal length As Long) As String
-        Thread.Sleep(1000)
-        Using log As New FileStream(SmtpLog, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
-            log.Position = length
-            Return New StreamReader(log).ReadToEnd()
-        End Using
-    End Function
 
     <Fact>
     Public Sub GoodQuestionIsMailedAndTheVisitorThankedOverAnEmptyForm()

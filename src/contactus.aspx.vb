@@ -83,7 +83,13 @@ Partial Class CydeTec_ContactUs
         ' The visitor's fields are HTML-encoded above because this body is sent as an HTML view.
         objEmail.AlternateViews.Add(htmlView)
         'send the Email
-        objEmailServer.Send(objEmail)
+        Try
+            objEmailServer.Send(objEmail)
+        Finally
+            objEmailServer.Dispose()
+            objEmail.Dispose()
+            objEmailMsg.Dispose()
+        End Try
         objEmailServer = Nothing
         objEmail = Nothing
 

@@ -16,7 +16,7 @@ Partial Class CydeTec_ContactUs
 
     Protected ReadOnly Property ApplicationInstance() As HttpApplication
         Get
-            Return (Context.ApplicationInstance)
+            Return Context.ApplicationInstance
         End Get
     End Property
 
